@@ -1,0 +1,27 @@
+Public Class QTPShowInfo
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
+        Me.Close()
+    End Sub
+    Private Sub LinkMelvevex_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkMelvevex.LinkClicked
+        ' Marking it visited redraws the link in the visited colour.
+        LinkMelvevex.LinkVisited = True
+        System.Diagnostics.Process.Start("http://www.panelmaker.example/QTP/uk_qtp.htm")
+    End Sub
+    Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        GrpBox2.Visible = True
+        ' Close starts hidden and disabled, so it appears only after the setup steps are shown.
+        BtnClose.Enabled = True
+        BtnClose.Visible = True
+    End Sub
+End Class
