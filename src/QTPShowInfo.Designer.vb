@@ -38,6 +38,7 @@ Partial Class QTPShowInfo
         '
         'LinkMelvevex
         '
+        Me.LinkMelvevex.AutoSize = True
         Me.LinkMelvevex.Location = New System.Drawing.Point(264, 128)
         Me.LinkMelvevex.Name = "LinkMelvevex"
         Me.LinkMelvevex.Size = New System.Drawing.Size(152, 16)

@@ -322,9 +322,9 @@ Public Class QTPShowMain
         End If
 
         ' Row 0 shows a 20-character window that starts RestQS characters in and wraps past the
-        ' end. Row 3 moves its window the other way. With the 56-character text at step 40, row 0
-        ' takes the last 16 characters and then the first 4. Row 3 gets RestQS = 56-40-20 = -4 and
-        ' takes the last 4 and then the first 16.
+        ' end. Row 3 moves its window over QTPInfo(2) the other way. With the 56-character text at
+        ' step 40, row 0 takes the last 16 characters and then the first 4. Row 3 gets
+        ' RestQS = 56-40-20 = -4 and takes the last 4 and then the first 16.
         KrQS = QTPInfo(1).Length
         RestQS = QTPExecStep Mod KrQS
         If RestQS + 20 > KrQS Then
@@ -343,11 +343,11 @@ Public Class QTPShowMain
         If RestQS < 0 Then
             FstPrtQS = RestQS + 20
             SndPrtQS = 20 - FstPrtQS
-            QTPInfo(3) = Microsoft.VisualBasic.Right(QTPInfo(1), SndPrtQS)
-            QTPInfo(4) = Microsoft.VisualBasic.Left(QTPInfo(1), FstPrtQS)
+            QTPInfo(3) = Microsoft.VisualBasic.Right(QTPInfo(2), SndPrtQS)
+            QTPInfo(4) = Microsoft.VisualBasic.Left(QTPInfo(2), FstPrtQS)
             QTPInfo(5) = QTPInfo(3) & QTPInfo(4)
         Else
-            QTPInfo(5) = Mid(QTPInfo(1), RestQS + 1, 20)
+            QTPInfo(5) = Mid(QTPInfo(2), RestQS + 1, 20)
         End If
         QTPPosCur(&H3, &H0)                         ' send posizione cursore alla riga 3 colonna 0
         QTPStr(QTPInfo(5))
