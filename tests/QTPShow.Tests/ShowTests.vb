@@ -58,6 +58,16 @@ Public Class ShowTests
     End Sub
 
     <Fact>
+    Public Sub Group8ShowsTheCodesRawAndGroup9LoopsBackToGroup1()
+        ScrollTo(8)
+        Tick(4)
+        Assert.Equal(New String(Enumerable.Range(236, 20).Select(Function(C) ChrW(C)).ToArray()), PanelRow(3))
+        Tick(9)
+        Assert.Equal("        down        ", PanelRow(3))
+        Assert.Equal(1, QTPShowMain.QTPExecGroup)
+    End Sub
+
+    <Fact>
     Public Sub StopHaltsTheShowAndStartResumesIt()
         Tick()
         Main.BtnStop.PerformClick()
