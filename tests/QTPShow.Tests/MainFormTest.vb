@@ -54,7 +54,7 @@ Public MustInherit Class MainFormTest
         Raise(Main.HScrlBarExecPnt, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, group))
     End Sub
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+    Protected Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
             .Invoke(target, New Object() {args})
     End Sub

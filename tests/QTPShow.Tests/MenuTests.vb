@@ -26,6 +26,42 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub InfoLinkHandsTheAddressToXdgOpenAndStaysOpen()
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Folder)
+        Dim Recorded As String = IO.Path.Combine(Folder, "args")
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$*"" > """ & Recorded & ".part"" && mv """ & Recorded & ".part"" """ & Recorded & """" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(Folder, "xdg-open")).WaitForExit()
+        Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
+        Dim StillOpen As Boolean, Failure As Exception = Nothing
+        Try
+            WhenShown(Of QTPShowInfo)(Sub(D)
+                                          Try
+                                              Raise(D.LinkMelvevex, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(D.LinkMelvevex.Links(0)))
+                                              StillOpen = D.Visible And Not D.IsDisposed
+                                          Catch Ex As Exception
+                                              Failure = Ex.GetBaseException()
+                                          End Try
+                                          D.Close()
+                                      End Sub)
+            Main.MnuInfo.PerformClick()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+        End Try
+        Dim Waited As Integer = 0
+        While Failure Is Nothing And Not IO.File.Exists(Recorded) And Waited < 10000
+            Threading.Thread.Sleep(50)
+            Waited += 50
+        End While
+        Dim Address As String = If(IO.File.Exists(Recorded), IO.File.ReadAllText(Recorded), Nothing)
+        IO.Directory.Delete(Folder, True)
+        Assert.Null(Failure)
+        Assert.True(StillOpen)
+        Assert.Equal("http://www.panelmaker.example/QTP/uk_qtp.htm", Address)
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsTitleAndVersionAndOKCloses()
         Dim About As frmAbout = Nothing
         Dim Title As String = Nothing, Version As String = Nothing
