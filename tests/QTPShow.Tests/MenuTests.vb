@@ -30,8 +30,9 @@ Public Class MenuTests
         Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(Folder)
         Dim Recorded As String = IO.Path.Combine(Folder, "args")
-        IO.File.WriteAllText(IO.Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$*"" > """ & Recorded & ".part"" && mv """ & Recorded & ".part"" """ & Recorded & """" & vbLf)
-        Process.Start("chmod", "+x " & IO.Path.Combine(Folder, "xdg-open")).WaitForExit()
+        Dim Opener As String = IO.Path.Combine(Folder, "xdg-open")
+        IO.File.WriteAllText(Opener, "#!/bin/sh" & vbLf & "printf '%s' ""$*"" > """ & Recorded & ".part"" && mv """ & Recorded & ".part"" """ & Recorded & """" & vbLf)
+        Process.Start("chmod", "+x " & Opener).WaitForExit()
         Dim OldPath As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
         Dim StillOpen As Boolean, Failure As Exception = Nothing
