@@ -441,6 +441,7 @@ Public Class QTPShowMain
         QTPStr(QTPInfo(5))
         QTPPosCur(&H1, 16)                          ' send posizione cursore alla riga 1 colonna 16
         QTPInfo(5) = QTPRndVar
+        QTPInfo(5) = QTPInfo(5).PadLeft(4)
         QTPStr(QTPInfo(5))
 
         If (QTPExecStep < 99) Then
@@ -535,6 +536,7 @@ Public Class QTPShowMain
 
         QTPPosCur(&H1, 16)                          ' send posizione cursore alla riga 1 colonna 16  
         QTPInfo(5) = QTPRndVar
+        QTPInfo(5) = QTPInfo(5).PadLeft(4)
         QTPStr(QTPInfo(5))
 
         ' Compares against the set point chosen in group 6. The five spaces in the other branch

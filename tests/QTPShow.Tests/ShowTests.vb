@@ -44,6 +44,19 @@ Public Class ShowTests
     End Sub
 
     <Fact>
+    Public Sub Group7ShowsEachReadingInFullBesideItsAlarmState()
+        QTPShowMain.QTPSetPoint = 999
+        ' A fixed seed repeats readings that include a shorter one after a longer one.
+        Rnd(-1)
+        Randomize(7)
+        ScrollTo(7)
+        For I As Integer = 1 To 20
+            Tick()
+            Assert.Equal(If(CInt(PanelRow(1).Substring(16)) > 999, "KO", "OK"), PanelRow(3).Substring(18))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Group6ClampsTheSetPointToFourPlaces()
         QTPShowMain.QTPSetPoint = 0
         ScrollTo(6)
